@@ -13,7 +13,7 @@ Module Ablesen_von_Anlagendaten
         Dim k As Integer
         'Lesen der Variablendatei
         Dim Datenfile_dateneingabe As StreamReader
-        Datenfile_dateneingabe = New StreamReader(Form1.Dateiname.TextBox1.Text)
+        Datenfile_dateneingabe = New StreamReader(Dateiname.dName.Text)
 
         lines = 1
         Zeilentext = ""
@@ -78,8 +78,7 @@ Module Ablesen_von_Anlagendaten
                         Zeilentext = Mid$(Zeilentext, 1, pos1 - 1)
                 End Select
 
-                ' The selected input mode decides which field gets the value: 0 writes to P_e, 1
-                ' to TextboxP_e.
+                ' Both input modes write the value to P_e; only mode 0 flags a line without a name.
                 Select Case Form1.ComboBox1.SelectedIndex
                     Case 0 'Eingabefeld
                         Select Case Zeilentext
@@ -92,7 +91,7 @@ Module Ablesen_von_Anlagendaten
                     Case 1
                         Select Case Zeilentext
                             Case Is = "P_e"
-                                Form1.TextboxP_e.Text = Wert
+                                Form1.P_e.Text = Wert
                         End Select
                 End Select
 

@@ -10,7 +10,7 @@ Module globale_variablen
     ''' WithEvents lets methods attach to the print events with Handles clauses.
     ''' </summary>
     Public WithEvents myPrintDocument As System.Drawing.Printing.PrintDocument
-    Public memoryImage As Bitmap
+    Public myBitmap As Bitmap
     Public sdatei As String
     Public datname As String
     Public dateipfad As String
