@@ -534,6 +534,14 @@ Partial Public Class Form1
         saugmunddurchmesser()
     End Sub
 
+    Private Sub TrackBar13_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar13.Scroll
+        Liefergrad.Text = TrackBar13.Value / 1000
+    End Sub
+
+    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
+        wirkungsgrade.Visible = True
+    End Sub
+
     Private Sub TrackBar5_Scroll(ByVal sender As Object, ByVal e As System.EventArgs)
         Beta2v.Text = TrackBar5.Value
     End Sub

@@ -13,6 +13,11 @@ Module Programm
         Application.DoEvents()
         Return f
     End Function
+
+    ''' <summary>Löst ein Ereignis aus, das sich nicht per Code klicken lässt (OnScroll, OnClick).</summary>
+    Sub Ausloesen(c As Control, ereignis As String)
+        c.GetType().GetMethod("On" & ereignis, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
 End Module
 
 Public Class Hauptfenster
