@@ -346,12 +346,14 @@ Partial Class Form1
         Me.TrackBar6.AutoSize = False
         Me.TrackBar6.BackColor = System.Drawing.Color.White
         Me.TrackBar6.Location = New System.Drawing.Point(203, 204)
-        Me.TrackBar6.Maximum = 0
+        Me.TrackBar6.Maximum = 120
+        Me.TrackBar6.Minimum = 80
         Me.TrackBar6.Name = "TrackBar6"
         Me.TrackBar6.Size = New System.Drawing.Size(125, 18)
         Me.TrackBar6.TabIndex = 78
         Me.TrackBar6.TickFrequency = 100000
         Me.TrackBar6.TickStyle = System.Windows.Forms.TickStyle.None
+        Me.TrackBar6.Value = 100
         Me.TrackBar6.Visible = False
         '
         'Label172
@@ -998,12 +1000,14 @@ Partial Class Form1
         Me.TrackBar8.AutoSize = False
         Me.TrackBar8.BackColor = System.Drawing.Color.White
         Me.TrackBar8.Location = New System.Drawing.Point(203, 228)
-        Me.TrackBar8.Maximum = 0
+        Me.TrackBar8.Maximum = 80
+        Me.TrackBar8.Minimum = 50
         Me.TrackBar8.Name = "TrackBar8"
         Me.TrackBar8.Size = New System.Drawing.Size(125, 18)
         Me.TrackBar8.TabIndex = 88
         Me.TrackBar8.TickFrequency = 100000
         Me.TrackBar8.TickStyle = System.Windows.Forms.TickStyle.None
+        Me.TrackBar8.Value = 50
         '
         'K_sch
         '

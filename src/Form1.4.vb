@@ -279,7 +279,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ComboBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox5.SelectedIndexChanged
         waehle_Auslegungsart()
     End Sub
 
@@ -542,13 +542,84 @@ Partial Public Class Form1
         wirkungsgrade.Visible = True
     End Sub
 
-    Private Sub TrackBar5_Scroll(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar5_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar5.Scroll
         Beta2v.Text = TrackBar5.Value
     End Sub
 
     Private Sub label137_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label137.TextChanged
         ' Durchmesser2 mirrors Label137 on every change.
         Durchmesser2.Text = Label137.Text
+    End Sub
+
+    Private Sub Beta2v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Beta2v.TextChanged
+        beta2.Text = Beta2v.Text
+    End Sub
+
+    Private Sub Durchmesser2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Durchmesser2.TextChanged
+        Durchmesserverhaeltnis()
+    End Sub
+
+    Private Sub TrackBar6_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar6.Scroll
+        ' Druckziffer von 0,80 bis 1,20 in Hundertsteln
+        Label172.Text = TrackBar6.Value / 100
+    End Sub
+
+    Private Sub TrackBar7_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar7.Scroll
+        k_M.Text = TrackBar7.Value / 1000
+    End Sub
+
+    Private Sub TrackBar8_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar8.Scroll
+        ' Schaufelfaktor von 5,0 bis 8,0 in Zehnteln
+        K_sch.Text = TrackBar8.Value / 10
+    End Sub
+
+    Private Sub TrackBar9_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar9.Scroll
+        Label292.Text = TrackBar9.Value
+    End Sub
+
+    Private Sub TrackBar10_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar10.Scroll
+        Label130.Text = TrackBar10.Value
+    End Sub
+
+    Private Sub TrackBar11_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar11.Scroll
+        Label183.Text = TrackBar11.Value / 1000
+    End Sub
+
+    Private Sub TrackBar12_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar12.Scroll
+        Label184.Text = TrackBar12.Value / 1000
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
+        ' Schaufeldicke s1 und s2 in mm je nach Schaufelwerkstoff
+        Select Case ComboBox2.SelectedIndex
+            Case 0 'Grauguss, Kupferlegierungen, Sonderstahlguss
+                TrackBar9.SetRange(3, 6)
+                TrackBar10.SetRange(3, 6)
+            Case 1 'Leichtmetallguss
+                TrackBar9.SetRange(4, 8)
+                TrackBar10.SetRange(4, 8)
+            Case 2 'Blech
+                TrackBar9.SetRange(1, 3)
+                TrackBar10.SetRange(1, 3)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Runs the pre-design, then the Geometrie and Schaufeln steps in the order their inputs need.
+    ''' </summary>
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Vordim_Druckkante()
+        Saugmunddurchmesser()
+        Breite_Saugkante()
+        Umfangsgeschwindigkeit()
+        berechne_beta1()
+        Schaufelzahl()
+        berechne_tau1()
+        Saugkantengeschwindigkeitsdreieck()
+        Durchmesserverhaeltnis()
+        Laufradbreite()
+        Druckkantengeschwindigkeitsdreieck()
+        Schaufelwinkelbeiwert()
     End Sub
 
 End Class

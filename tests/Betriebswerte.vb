@@ -50,8 +50,8 @@ Public Class Betriebswerte
         Next
     End Sub
 
-    <Fact>
-    Public Sub Berechne_restliche_Betriebskennwerte()
+    ''' <summary>Das Beispiel der Betriebswerte: Hges 50, ΔH_DL 45, V̇ 100, Wasser 20 °C, 2-poliger Motor.</summary>
+    Shared Function Betriebswerte_berechnet() As Form1
         Dim f = NeuesForm1()
         f.RadioButton6.Checked = True
         f.RadioButton9.Checked = True
@@ -72,6 +72,12 @@ Public Class Betriebswerte
         f.GeschwUW.Text = "0"
         f.TabControl1.SelectedIndex = 2
         f.Button4.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Berechne_restliche_Betriebskennwerte()
+        Dim f = Betriebswerte_berechnet()
         Assert.Equal({"490,500", "5", "117,647", "0,077", "19,429", "1,001", "60,501", "3,310"},
                      {f.Y.Text, f.Hs.Text, f.V_pktLa.Text, f.spezDrehzahl.Text, f.P_e.Text, f.DruckUW.Text, f.Halteenergie.Text, f.zulSaughoehe.Text})
     End Sub

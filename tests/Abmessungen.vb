@@ -1,0 +1,84 @@
+Imports Kreiselpumpenberechnung
+
+Public Class Abmessungen
+
+    Shared Sub Regler(r As TrackBar, wert As Integer)
+        r.Value = wert
+        Ausloesen(r, "Scroll")
+    End Sub
+
+    <Fact>
+    Public Sub Welle_Nabe_und_Saugmund()
+        Dim f = Betriebswerte.Betriebswerte_berechnet()
+        f.TabControl1.SelectedIndex = 3
+        Regler(f.TrackBar2, 15)
+        f.WellenD.Text = "30"
+        Regler(f.TrackBar1, 40)
+        Ausloesen(f.TrackBar3, "Scroll")
+        Regler(f.TrackBar3, f.TrackBar3.Maximum)
+        Ausloesen(f.TrackBar4, "Scroll")
+        Regler(f.TrackBar4, 1100)
+        Assert.Equal({"15", "27,8", "40", "0,157", "4,9", "4,5", "104,1"},
+                     {f.zulTorsion.Text, f.WellenDmin.Text, f.NabenD.Text, f.Einlaufziffer.Text, f.mSaugseitenV.Text, f.SaugmundV.Text, f.SaugmundD.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Schaufeldaten()
+        Dim f = NeuesForm1()
+        For Each fall In {(0, 3, 6), (1, 4, 8), (2, 1, 3)}
+            f.ComboBox2.SelectedIndex = fall.Item1
+            Assert.Equal({fall.Item2, fall.Item3, fall.Item2, fall.Item3}, {f.TrackBar9.Minimum, f.TrackBar9.Maximum, f.TrackBar10.Minimum, f.TrackBar10.Maximum})
+        Next
+        Regler(f.TrackBar9, 2)
+        Regler(f.TrackBar10, 3)
+        Regler(f.TrackBar8, 65)
+        Regler(f.TrackBar7, 700)
+        Regler(f.TrackBar11, 0)
+        Regler(f.TrackBar12, 1800)
+        Assert.Equal({"2", "3", "6,5", "0,7", "0", "1,8"}, {f.Label292.Text, f.Label130.Text, f.K_sch.Text, f.k_M.Text, f.Label183.Text, f.Label184.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Vorauslegung_ueber_Druckziffer()
+        Dim f = Betriebswerte.Betriebswerte_berechnet()
+        f.TabControl1.SelectedIndex = 3
+        f.WellenD.Text = "30"
+        f.mSaugseitenV.Text = "4,5"
+        f.SaugmundV.Text = "4,1"
+        f.eta_sch.Text = "0,85"
+        f.ComboBox5.SelectedIndex = 0
+        Assert.True(f.TrackBar5.Visible And Not f.TrackBar6.Visible)
+        f.ComboBox5.SelectedIndex = 1
+        Assert.True(f.TrackBar6.Visible And Not f.TrackBar5.Visible)
+        Regler(f.TrackBar6, 110)
+        f.Button10.PerformClick()
+        Assert.Equal({"1,1", "43,69", "43,69", "198", "198", "0,55"},
+                     {f.Label172.Text, f.Beta2v.Text, f.beta2.Text, f.Label137.Text, f.Durchmesser2.Text, f.Label182.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Berechne_Geometriedaten()
+        Dim f = Betriebswerte.Betriebswerte_berechnet()
+        f.TabControl1.SelectedIndex = 3
+        f.WellenD.Text = "30"
+        f.mSaugseitenV.Text = "4,5"
+        f.SaugmundV.Text = "4,1"
+        f.ComboBox3.SelectedIndex = 1
+        Regler(f.TrackBar8, 65)
+        f.eta_sch.Text = "0,85"
+        f.ComboBox5.SelectedIndex = 0
+        Regler(f.TrackBar5, 25)
+        Assert.Equal("25", f.beta2.Text)
+        f.Button10.PerformClick()
+        Assert.Equal({"214", "109", "21", "16,437", "18,187", "7", "0,51", "1,063"},
+                     {f.Durchmesser2.Text, f.Durchmesser1.Text, f.Breite1.Text, f.uV1.Text, f.beta1.Text, f.z_La.Text, f.Label182.Text, f.Label184.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Berechne_Geometriedaten_auf_leeren_Seiten()
+        Dim f = NeuesForm1()
+        f.TabControl1.SelectedIndex = 3
+        f.Button10.PerformClick()
+        Assert.Equal({"", "", "", "0"}, {f.Durchmesser2.Text, f.Durchmesser1.Text, f.beta1.Text, f.z_La.Text})
+    End Sub
+End Class
