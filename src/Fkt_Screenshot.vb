@@ -6,6 +6,9 @@ Module Fkt_Screenshot
 
         ' The caller owns the bitmap; a zero width or height makes this throw.
         Screenshot = New Drawing.Bitmap(cw, ch)
-        Ctrl.DrawToBitmap(Screenshot, System.Drawing.Rectangle.FromLTRB(0, 0, cw, ch))
+        ' Copied from the screen: Mono's DrawToBitmap leaves out the child controls.
+        Using g As Graphics = Graphics.FromImage(Screenshot)
+            g.CopyFromScreen(Ctrl.Parent.PointToScreen(Ctrl.Location), Point.Empty, Ctrl.Size)
+        End Using
     End Function
 End Module

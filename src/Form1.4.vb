@@ -124,6 +124,26 @@ Partial Public Class Form1
         tabb5 = True
     End Sub
 
+    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
+        Dateiname.Visible = True
+        tabb1 = True
+    End Sub
+
+    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
+        Dateiname.Visible = True
+        tabb2 = True
+    End Sub
+
+    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
+        Dateiname.Visible = True
+        tabb3 = True
+    End Sub
+
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
+        Dateiname.Visible = True
+        tabb4 = True
+    End Sub
+
     Private Sub myPrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles myPrintDocument.PrintPage
 
         Dim x, y As Integer
@@ -185,9 +205,7 @@ Partial Public Class Form1
 
         ' The bitmap is the control's current size. It must be in myBitmap before Print, because
         ' the PrintPage handler reads that field.
-        Dim r As New Rectangle(0, 0, Vorgaben.Width, Vorgaben.Height)
-        myBitmap = New Bitmap(Vorgaben.Width, Vorgaben.Height)
-        Vorgaben.DrawToBitmap(myBitmap, r)
+        myBitmap = Screenshot(Vorgaben)
 
         ' A new PrintDocument is made on every call, and the dialog edits that document's own
         ' settings.
@@ -208,9 +226,7 @@ Partial Public Class Form1
 
     Public Sub drucke_Pumpenbauart()
 
-        Dim r As New Rectangle(0, 0, Pumpenbauart.Width, Pumpenbauart.Height)
-        myBitmap = New Bitmap(Pumpenbauart.Width, Pumpenbauart.Height)
-        Pumpenbauart.DrawToBitmap(myBitmap, r)
+        myBitmap = Screenshot(Pumpenbauart)
 
         myPrintDocument = New PrintDocument
         Dim MyPrintDialog As New PrintDialog()
@@ -228,9 +244,7 @@ Partial Public Class Form1
 
     Public Sub drucke_Abmessungen1()
 
-        Dim r As New Rectangle(0, 0, Abmessungen1.Width, Abmessungen1.Height)
-        myBitmap = New Bitmap(Abmessungen1.Width, Abmessungen1.Height)
-        Abmessungen1.DrawToBitmap(myBitmap, r)
+        myBitmap = Screenshot(Abmessungen1)
 
         myPrintDocument = New PrintDocument
         Dim MyPrintDialog As New PrintDialog()
@@ -248,9 +262,7 @@ Partial Public Class Form1
 
     Public Sub drucke_Abmessungen2()
 
-        Dim r As New Rectangle(0, 0, Abmessungen2.Width, Abmessungen2.Height)
-        myBitmap = New Bitmap(Abmessungen2.Width, Abmessungen2.Height)
-        Abmessungen2.DrawToBitmap(myBitmap, r)
+        myBitmap = Screenshot(Abmessungen2)
 
         myPrintDocument = New PrintDocument
         Dim MyPrintDialog As New PrintDialog()
@@ -602,6 +614,11 @@ Partial Public Class Form1
                 TrackBar9.SetRange(1, 3)
                 TrackBar10.SetRange(1, 3)
         End Select
+        ' Each new material resets both thicknesses to its smallest value.
+        TrackBar9.Value = TrackBar9.Minimum
+        TrackBar10.Value = TrackBar10.Minimum
+        Label292.Text = TrackBar9.Value
+        Label130.Text = TrackBar10.Value
     End Sub
 
     ''' <summary>

@@ -99,6 +99,7 @@ Module csv_lesen
             ' CDbl parses with the current culture's decimal separator. A result outside the
             ' trackbar's Minimum to Maximum range throws, and the remaining fields stay unread.
             Form1.TrackBar13.Value = CDbl(Split(zeilen(22), ";")(2)) * 1000
+            Form1.Liefergrad.Text = Split(zeilen(22), ";")(2)
             Form1.V_pkt.Text = Split(zeilen(23), ";")(2)
             Form1.V_pktLa.Text = Split(zeilen(24), ";")(2)
             Form1.zulSaughoehe.Text = Split(zeilen(25), ";")(2)
@@ -142,12 +143,10 @@ Module csv_lesen
             Form1.WellenD.Text = Split(zeilen(50), ";")(2)
             Form1.TrackBar1.Value = CDbl(Split(zeilen(51), ";")(2))
             Form1.NabenD.Text = Form1.TrackBar1.Value
-            ' This uses the same kind of scaling, by 100, so 0.15 becomes 15. The text box gets
-            ' the unscaled text of the same row.
-            Form1.TrackBar3.Value = CDbl(Split(zeilen(52), ";")(2)) * 100
+            ' Einlaufziffer and c_SM go into their labels only: TrackBar3 and TrackBar4 hold other
+            ' scales in ranges that their Scroll handlers set when they are moved.
             Form1.Einlaufziffer.Text = Split(zeilen(52), ";")(2)
             Form1.mSaugseitenV.Text = Split(zeilen(53), ";")(2)
-            Form1.TrackBar4.Value = CDbl(Split(zeilen(54), ";")(2))
             Form1.SaugmundV.Text = Split(zeilen(54), ";")(2)
             Form1.SaugmundD.Text = Split(zeilen(55), ";")(2)
 
@@ -185,9 +184,9 @@ Module csv_lesen
 
             End If
 
-            Form1.TrackBar9.Text = Split(zeilen(59), ";")(2)
-            Form1.TrackBar10.Text = Split(zeilen(60), ";")(2)
-            Form1.TrackBar8.Text = Split(zeilen(61), ";")(2)   'zVplLa
+            Form1.Label292.Text = Split(zeilen(59), ";")(2)
+            Form1.Label130.Text = Split(zeilen(60), ";")(2)
+            Form1.K_sch.Text = Split(zeilen(61), ";")(2)   'zVplLa
             Form1.z_La.Text = Split(zeilen(62), ";")(2)
             Dim zVpl As String
             zVpl = Split(zeilen(63), ";")(0)
@@ -197,7 +196,7 @@ Module csv_lesen
                 Form1.ComboBox5.SelectedIndex = 1
 
             End If
-            Form1.TrackBar8.Text = Split(zeilen(64), ";")(2) 'zVpl
+            Form1.k_M.Text = Split(zeilen(64), ";")(2) 'zVpl
             Form1.Beta2v.Text = Split(zeilen(65), ";")(2)
             Form1.Label172.Text = Split(zeilen(66), ";")(2)
             Form1.Label137.Text = Split(zeilen(67), ";")(2)
@@ -217,8 +216,8 @@ Module csv_lesen
             Form1.aV2.Text = Split(zeilen(85), ";")(2)
             Form1.TextBox68.Text = Split(zeilen(86), ";")(2)
             Form1.rV2.Text = Split(zeilen(87), ";")(2)
-            Form1.alpha2.Text = Split(zeilen(88), ";")(2)
-            Form1.beta2.Text = Split(zeilen(89), ";")(2)
+            Form1.beta2.Text = Split(zeilen(88), ";")(2)
+            Form1.alpha2.Text = Split(zeilen(89), ";")(2)
             Form1.tau2.Text = Split(zeilen(90), ";")(2)
 
             Form1.Label182.Text = Split(zeilen(92), ";")(2)

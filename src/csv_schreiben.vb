@@ -227,6 +227,7 @@ Module csv_schreiben
         ' replaced. Exporting one section after another therefore leaves only the last section in
         ' the file.
         Dim writer As New System.IO.StreamWriter(sdatei & "\" & datname & ".csv")
+        writer.NewLine = vbCrLf
         writer.WriteLine("Vorgaben")
         writer.WriteLine(" ")
         For i = 0 To 23
@@ -302,6 +303,7 @@ Module csv_schreiben
             Spalte(8) = Form1.P_e.Text
         End If
         Dim writer As New System.IO.StreamWriter(sdatei & "\" & datname & ".csv")
+        writer.NewLine = vbCrLf
         writer.WriteLine("Pumpenbauart")
         writer.WriteLine(" ")
         For i = 0 To 8
@@ -420,6 +422,7 @@ Module csv_schreiben
         End If
 
         Dim writer As New System.IO.StreamWriter(sdatei & "\" & datname & ".csv")
+        writer.NewLine = vbCrLf
         writer.WriteLine("Abmessungen 1")
         writer.WriteLine(" ")
         ' Loops 0–7, 11–14 and 16–19 skip the placeholder slots. The combo box lines are written
@@ -459,7 +462,7 @@ Module csv_schreiben
         Ueberschrift = Split(Ueberschrift1, ", ")
         ' The 23 symbols must line up with the 23 headings and 23 units by index. The trailing "."
         ' in "Y_schUnendl." is part of the written text.
-        label1 = "D1, b1, u1, c1, w1, alpha1, beta1, tau1, D2, b2, u2, c2, c2m, w2, alpha2, beta2, tau2, D1/D2, psi', psi'_korr, k_M, p, Y_schUnendl."
+        label1 = "D1, b1, u1, c1, w1, alpha1, beta1, tau1, D2, b2, u2, c2, c2m, w2, beta2, alpha2, tau2, D1/D2, psi', psi'_korr, k_M, p, Y_schUnendl."
         Label = Split(label1, ", ")
         einheit1 = "mm, mm, m/s, m/s, m/s, °, °,  , mm, mm, m/s, m/s, m/s, m/s, °, °,  ,  ,  ,  ,  ,  , m^2/s^2"
         einheit = Split(einheit1, ", ")
@@ -578,6 +581,7 @@ Module csv_schreiben
         End If
 
         Dim writer As New System.IO.StreamWriter(sdatei & "\" & datname & ".csv")
+        writer.NewLine = vbCrLf
         writer.WriteLine("Abmessungen2")
         writer.WriteLine(" ")
         writer.WriteLine("Saugkante")
@@ -608,6 +612,7 @@ Module csv_schreiben
         ' A single writer stays open for the whole routine. Every section is appended in order to
         ' the same file, and the file is only complete after the Close at the end.
         Dim writer As New System.IO.StreamWriter(sdatei & "\" & datname & ".csv")
+        writer.NewLine = vbCrLf
 
         ' An empty header field still writes its caption, for example "Projekt: ", so the first
         ' three lines always keep the same layout.
@@ -995,7 +1000,7 @@ Module csv_schreiben
         Dim Spalte3(22) As String
         Ueberschrift1 = "Saugkantendurchmesser, Laufradbreite, Umfangsgeschwindigkeit, Absolutgeschwindigkeit, Relativgeschwindigkeit, Absolutstroemungswinkel, Relativstroemungswinkel, Schaufelverengungsfaktor, Druckkantendurchmesser, Laufradbreite, Umfangsgeschwindigkeit, Absolutgeschwindigkeit, Absolutgeschwindigkeit, Relativgeschwindigkeit, Relativstroemungswinkel, Absolutstroemungswinkel, Schaufelverengungsfaktor, Durchmesserverhaeltnis, Schaufelwinkelbeiwert, Modifizierter Schaufelwinkelbeiwert, Minderarbeitsfaktor, Arbeitsminderungszahl, spez. theor. Arbeit"
         Ueberschrift = Split(Ueberschrift1, ", ")
-        label1 = "D1, b1, u1, c1, w1, alpha1, beta1, tau1, D2, b2, u2, c2, c2m, w2, alpha2, beta2, tau2, D1/D2, psi', psi'_korr, k_M, p, Y_schUnendl."
+        label1 = "D1, b1, u1, c1, w1, alpha1, beta1, tau1, D2, b2, u2, c2, c2m, w2, beta2, alpha2, tau2, D1/D2, psi', psi'_korr, k_M, p, Y_schUnendl."
         Label = Split(label1, ", ")
         einheit1 = "mm, mm, m/s, m/s, m/s, °, °,  , mm, mm, m/s, m/s, m/s, m/s, °, °,  ,  ,  ,  ,  ,  , m^2/s^2"
         einheit = Split(einheit1, ", ")

@@ -28,6 +28,7 @@ Public Class Abmessungen
         For Each fall In {(0, 3, 6), (1, 4, 8), (2, 1, 3)}
             f.ComboBox2.SelectedIndex = fall.Item1
             Assert.Equal({fall.Item2, fall.Item3, fall.Item2, fall.Item3}, {f.TrackBar9.Minimum, f.TrackBar9.Maximum, f.TrackBar10.Minimum, f.TrackBar10.Maximum})
+            Assert.Equal({fall.Item2.ToString(), fall.Item2.ToString()}, {f.Label292.Text, f.Label130.Text})
         Next
         Regler(f.TrackBar9, 2)
         Regler(f.TrackBar10, 3)
@@ -56,9 +57,8 @@ Public Class Abmessungen
                      {f.Label172.Text, f.Beta2v.Text, f.beta2.Text, f.Label137.Text, f.Durchmesser2.Text, f.Label182.Text})
     End Sub
 
-    <Fact>
-    Public Sub Berechne_Geometriedaten()
-        Dim f = Betriebswerte.Betriebswerte_berechnet()
+    ''' <summary>Das Beispiel der Geometrie nach den Betriebswerten: D_W 30, c0m 4,5, c_SM 4,1, Spiralgehäuse, K_sch 6,5, β2 25.</summary>
+    Shared Sub Geometrie_berechnet(f As Form1)
         f.TabControl1.SelectedIndex = 3
         f.WellenD.Text = "30"
         f.mSaugseitenV.Text = "4,5"
@@ -70,6 +70,12 @@ Public Class Abmessungen
         Regler(f.TrackBar5, 25)
         Assert.Equal("25", f.beta2.Text)
         f.Button10.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Berechne_Geometriedaten()
+        Dim f = Betriebswerte.Betriebswerte_berechnet()
+        Geometrie_berechnet(f)
         Assert.Equal({"214", "109", "21", "16,437", "18,187", "7", "0,51", "1,063"},
                      {f.Durchmesser2.Text, f.Durchmesser1.Text, f.Breite1.Text, f.uV1.Text, f.beta1.Text, f.z_La.Text, f.Label182.Text, f.Label184.Text})
     End Sub
