@@ -2,11 +2,6 @@ Imports Kreiselpumpenberechnung
 
 Public Class Abmessungen
 
-    Shared Sub Regler(r As TrackBar, wert As Integer)
-        r.Value = wert
-        Ausloesen(r, "Scroll")
-    End Sub
-
     <Fact>
     Public Sub Welle_Nabe_und_Saugmund()
         Dim f = Betriebswerte.Betriebswerte_berechnet()

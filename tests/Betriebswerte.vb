@@ -85,8 +85,7 @@ Public Class Betriebswerte
     <Fact>
     Public Sub Liefergrad_folgt_dem_Regler()
         Dim f = NeuesForm1()
-        f.TrackBar13.Value = 900
-        Ausloesen(f.TrackBar13, "Scroll")
+        Regler(f.TrackBar13, 900)
         Assert.Equal("0,9", f.Liefergrad.Text)
         f.V_pkt.Text = "90"
         berechne_Laufraddurchsatz()

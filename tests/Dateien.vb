@@ -20,12 +20,12 @@ Public Class Dateien
     <Fact>
     Public Sub Alles_sichern_und_wieder_laden()
         Dim f = Betriebswerte.Betriebswerte_berechnet()
-        Abmessungen.Regler(f.TrackBar2, 15)
+        Regler(f.TrackBar2, 15)
         Ausloesen(f.TrackBar3, "Scroll")
         Abmessungen.Geometrie_berechnet(f)
-        Abmessungen.Regler(f.TrackBar13, 900)
+        Regler(f.TrackBar13, 900)
         f.ComboBox2.SelectedIndex = 1
-        Abmessungen.Regler(f.TrackBar9, 6)
+        Regler(f.TrackBar9, 6)
         sdatei = IO.Path.GetTempPath().TrimEnd("/"c)
         datname = "rundlauf"
         gesamtliste()

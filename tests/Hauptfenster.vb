@@ -18,6 +18,12 @@ Module Programm
     Sub Ausloesen(c As Control, ereignis As String)
         c.GetType().GetMethod("On" & ereignis, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>Zieht einen Regler auf einen Wert, wie es der Benutzer tut.</summary>
+    Sub Regler(r As TrackBar, wert As Integer)
+        r.Value = wert
+        Ausloesen(r, "Scroll")
+    End Sub
 End Module
 
 Public Class Hauptfenster
