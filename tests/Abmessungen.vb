@@ -1,5 +1,3 @@
-Imports Kreiselpumpenberechnung
-
 Public Class Abmessungen
 
     <Fact>

@@ -1,5 +1,3 @@
-Imports Kreiselpumpenberechnung
-
 Public Class Dateien
 
     Shared Function Felder(f As Form1) As Dictionary(Of String, String)

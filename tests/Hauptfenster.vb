@@ -1,5 +1,3 @@
-Imports Kreiselpumpenberechnung
-
 ''' <summary>Startet Form1 so, wie das Programm es tut: über seine Standardinstanz, neu und sichtbar.</summary>
 Module Programm
     Function Fenster() As Global.Kreiselpumpenberechnung.My.MyProject.MyForms
