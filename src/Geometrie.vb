@@ -318,7 +318,7 @@ Module Geometrie
 
         ' The same 0.87 factor on the meridional speed is used in Laufradbreite.
         c2m = 0.87 * CDbl(Form1.mSaugseitenV.Text)
-        u2wert_aus_ew = (c2m / (2 * Math.Tan(beta2))) + Math.Sqrt(m + (c2m / ((2 * beta2) ^ 2)))
+        u2wert_aus_ew = c2m / (2 * Math.Tan(beta2 * Math.PI / 180)) + Math.Sqrt(m + (c2m / (2 * Math.Tan(beta2 * Math.PI / 180))) ^ 2)
 
         Form1.uV2.Text = Format(u2wert_aus_ew, "0.000")
         Form1.Label297.Text = Format(m, "0.000")
@@ -364,7 +364,7 @@ Module Geometrie
         ' Run first so that tau2 is current before it is checked and read below.
         berechne_tau2()
         'der Formelzeichen b_2
-        '= (m * 3600) / (0.87 * mSaugseitenV * Pi * Durchmesser2 * tau2) mit a1 = k * Cm1 
+        '= (m / 3600) * tau2 / (0.87 * mSaugseitenV * Pi * Durchmesser2[m]) mit a1 = k * Cm1 
         If Form1.V_pktLa.Text = "" Then
             Exit Sub
         End If
@@ -383,7 +383,7 @@ Module Geometrie
         Dim d2 As Double = CDbl(Form1.Durchmesser2.Text)
         Dim tau2 As Double = CDbl(Form1.tau2.Text)
         Dim b2 As Double
-        b2 = m / ((c2m) * d2 * Math.PI / tau2)
+        b2 = (m / 3600 * 1000) / (c2m * d2 / 1000 * Math.PI / tau2)
         Form1.Breite2.Text = Format(b2, "0.000")
     End Sub
 

@@ -71,6 +71,8 @@ Public Class Abmessungen
         Geometrie_berechnet(f)
         Assert.Equal({"214", "109", "21", "16,437", "18,187", "7", "0,51", "1,063"},
                      {f.Durchmesser2.Text, f.Durchmesser1.Text, f.Breite1.Text, f.uV1.Text, f.beta1.Text, f.z_La.Text, f.Label182.Text, f.Label184.Text})
+        ' u2 = c2m / (2 tan β2) + √(Y_sch∞ + (c2m / (2 tan β2))²) mit c2m = 0,87 · 4,5 und Y_sch∞ = 794,847; b2 = 117,647 / 3600 · τ2 / (c2m · π · 0,214 m) in mm
+        Assert.Equal({"794,847", "32,702", "12,416"}, {f.Label297.Text, f.uV2.Text, f.Breite2.Text})
     End Sub
 
     <Fact>
