@@ -48,8 +48,8 @@ Module Ablesen_von_Anlagendaten
 
             ' A line is only evaluated once its carriage return is reached.
             If Text(i) = Chr(13) Then
-                Zeilentext = Mid$(Textinhalt, k, i - 1)
-                k = i
+                Zeilentext = Mid$(Textinhalt, k, i - k)
+                k = i + 2
 
                 ' A line reads as name;value;... For the first line "P_e;5.2;kW", the name is
                 ' "P_e" and the value "5.2". Without a semicolon the value is empty.
@@ -73,9 +73,9 @@ Module Ablesen_von_Anlagendaten
 
                 Select Case pos3
                     Case Is = 0
-                        Zeilentext = Mid$(Zeilentext, 1, pos1 - 1)
+                        If pos1 > 0 Then Zeilentext = Mid$(Zeilentext, 1, pos1 - 1)
                     Case Else
-                        Zeilentext = Mid$(Zeilentext, 1, pos1 - 1)
+                        If pos1 > 0 Then Zeilentext = Mid$(Zeilentext, 1, pos1 - 1)
                 End Select
 
                 ' Both input modes write the value to P_e; only mode 0 flags a line without a name.

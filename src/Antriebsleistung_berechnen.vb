@@ -1,18 +1,20 @@
 Module Antriebsleistung_berechnen
     Sub Berechne_Antriebsleistung()
 
-        ' An empty density field is only coloured red, and rho is not assigned here.
+        ' An empty density field is coloured red, and no power is computed.
         Select Case Form1.ComboBox1.SelectedIndex
 
             Case 0 '0-Eingabe im Textfeld
                 If Form1.Labelwasserdichte.Text = "" Then
                     Form1.Labelwasserdichte.ForeColor = Color.Red
+                    Exit Sub
                 Else
                     rho = CDbl(Form1.Labelwasserdichte.Text)
                 End If
             Case 1
                 If Form1.TextboxWasserdichte.Text = "" Then
                     Form1.TextboxWasserdichte.ForeColor = Color.Red
+                    Exit Sub
                 Else
                     rho = CDbl(Form1.TextboxWasserdichte.Text)
                 End If

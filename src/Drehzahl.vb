@@ -12,6 +12,9 @@ Module Drehzahl
                 Form1.Drehzahl.Visible = False
             Case 2 'numerische Eingabe
                 Form1.Label5.Visible = False
+                ' Emptied so that the guards, which pass while either field holds a speed, do not
+                ' pass on the hidden motor speed while Drehzahl is still empty.
+                Form1.Label5.Text = ""
                 ' Cleared so a speed typed earlier does not carry over.
                 Form1.Drehzahl.Text = ""
                 Form1.Drehzahl.Visible = True

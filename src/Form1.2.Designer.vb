@@ -640,11 +640,14 @@ Partial Class Form1
         '
         Me.TrackBar4.AutoSize = False
         Me.TrackBar4.Location = New System.Drawing.Point(227, 159)
+        Me.TrackBar4.Maximum = 1250
+        Me.TrackBar4.Minimum = 1000
         Me.TrackBar4.Name = "TrackBar4"
         Me.TrackBar4.Size = New System.Drawing.Size(125, 18)
         Me.TrackBar4.TabIndex = 42
         Me.TrackBar4.TickFrequency = 100000
         Me.TrackBar4.TickStyle = System.Windows.Forms.TickStyle.None
+        Me.TrackBar4.Value = 1000
         '
         'SaugmundV
         '

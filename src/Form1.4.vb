@@ -435,8 +435,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub WellenD_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WellenD.TextChanged
-        TrackBar1.Enabled = True
-        ' An empty shaft diameter collapses the range to 0..0 and clears the hub diameter.
+        TrackBar1.Enabled = WellenD.Text <> ""
+        ' An empty shaft diameter disables the slider, collapses the range to 0..0 and clears the
+        ' hub diameter.
         If WellenD.Text = "" Then
             TrackBar1.Minimum = 0
             TrackBar1.Maximum = 0

@@ -42,8 +42,12 @@ Module Geometrie
             Exit Sub
         End If
 
-        ' SaugmundD must already hold a number, so Saugmunddurchmesser runs first. For example
-        ' 94.2 is rounded to 94, plus 2 gives 96.
+        If Form1.SaugmundD.Text = "" Then
+            Exit Sub
+        End If
+
+        ' SaugmundD comes from Saugmunddurchmesser, which runs first. For example 94.2 is rounded
+        ' to 94, plus 2 gives 96.
         Dim Dm As Double = Math.Round(CDbl(Form1.SaugmundD.Text)) + 2
         Form1.Durchmesser1.Text = Dm
 
@@ -70,8 +74,8 @@ Module Geometrie
         If Form1.Durchmesser1.Text = "" Then
             GoTo 10
         End If
-        ' The guard passes when either speed field is filled, so the field chosen by ComboBox6
-        ' must itself hold a number.
+        ' The guard passes when either speed field is filled. Drehzahl_waehlen empties Label5 for
+        ' index 2, so the field chosen by ComboBox6 then holds the number.
         If Form1.Drehzahl.Text = "" And Form1.Label5.Text = "" Then
             GoTo 10
         End If
@@ -179,7 +183,7 @@ Module Geometrie
             Dim u1vert As Double
             u1vert = CDbl(Form1.uV1.Text)
             Dim Vha As Double
-            Vha = Math.Atan(beta) * u1vert
+            Vha = Math.Tan(beta * Math.PI / 180) * u1vert
             Form1.aV1.Text = Format(Vha, "0.000")
         End If
 20: ' zu berechnen: u_1
@@ -193,7 +197,7 @@ Module Geometrie
             Dim a1vert As Double, beta As Double, uxy As Double
             a1vert = CDbl(Form1.aV1.Text)
             beta = CDbl(Form1.beta1.Text)
-            uxy = a1vert / Math.Atan(beta)
+            uxy = a1vert / Math.Tan(beta * Math.PI / 180)
             Form1.uV1.Text = Format(uxy, "0.000")
         End If
 30:
@@ -244,18 +248,18 @@ Module Geometrie
         Form1.Label183.Text = Format(k, "0.000")
 
         'Berechnung des Schaufelwinkelbeiwert in Abhängigkeit zu phi:
-        Dim kprima As Double
+        Dim kprima As Double = k
         Dim phi As Double
         If Form1.Label182.Text = "" Then
             GoTo 10
         End If
-        ' kprima is set only when phi is 0.5 or more; otherwise it stays 0.
+        ' kprima is recomputed only when phi is 0.5 or more; otherwise it stays k.
         If CDbl(Form1.Label182.Text) >= 0.5 Then
             phi = CDbl(Form1.Label182.Text)
             kprima = 1.8 * phi * k
         End If
 10:
-        Form1.Label184.Text = Format(k, "0.000")
+        Form1.Label184.Text = Format(kprima, "0.000")
 
         ' jetzt die evtl. Berechnung für das Durchmesserverhältnis phi kleiner als 0.5
 
@@ -296,6 +300,9 @@ Module Geometrie
         If Form1.eta_sch.Text = "" Then
             Exit Sub
         End If
+        If Form1.mSaugseitenV.Text = "" Then
+            Exit Sub
+        End If
 
         Dim beta2 As Double
         Dim Stufenarbeit As Double
@@ -310,7 +317,7 @@ Module Geometrie
 
 
         ' The divisor is the product of Label293 (H2) and eta_sch, so 500 / (0.737 * 0.9) gives
-        ' about 753.8. Label293, beta2 and mSaugseitenV are read without an empty check, so
+        ' about 753.8. Label293 and beta2 are read without an empty check, so
         ' Schaufelwinkelbeiwert has to fill them first.
         m = Stufenarbeit / (H2 * eta_sch)
 
@@ -429,8 +436,10 @@ Module Geometrie
             If Form1.mSaugseitenV.Text = "" Then
                 GoTo 10
             End If
-            ' tau1 is read unchecked, so berechne_tau1 must have filled it. For example 1.03 * 2 =
-            ' 2.06.
+            If Form1.tau1.Text = "" Then
+                GoTo 10
+            End If
+            ' tau1 comes from berechne_tau1. For example 1.03 * 2 = 2.06.
             Dim tau1 As Double = CDbl(Form1.tau1.Text)
             Dim cm1 As Double = CDbl(Form1.mSaugseitenV.Text)
             Dim geschwindigkeita As Double
@@ -479,7 +488,10 @@ Module Geometrie
 
 
             End If
-            ' tau2 is read unchecked, so berechne_tau2 must have filled it.
+            If Form1.tau2.Text = "" Then
+                GoTo 10
+            End If
+            ' tau2 comes from berechne_tau2.
             Dim tau2 As Double = CDbl(Form1.tau2.Text)
             Dim cm2 As Double = CDbl(Form1.mSaugseitenV.Text)
             Dim geschwindigkeita As Double

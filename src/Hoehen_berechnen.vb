@@ -69,7 +69,7 @@ Module Hoehen_berechnen
             End If
         Else
             If Form1.dHDL.Text = "" Then
-                If Form1.Hges.Visible Then
+                If Form1.Hges.Text = "" Then
                     If Form1.Hges.Text = "" Then
 
                     End If
@@ -77,7 +77,7 @@ Module Hoehen_berechnen
                 Else
                     If Form1.Hs.Text = "" Then
                     Else
-                        ' Reached only when dHDL is empty and Hges is hidden. Hs is already filled
+                        ' Reached only when dHDL is empty and Hges is filled. Hs is already filled
                         ' on this path.
                         Hs = CDbl(Form1.Hs.Text)
                         Hges = CDbl(Form1.Hges.Text)

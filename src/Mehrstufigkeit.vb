@@ -24,7 +24,7 @@ Module Mehrstufigkeit
             End If
         End If
 
-        ' Adds 0.5 before formatting as a whole number, so 2.3 stages shows as 3.
+        ' Rounds up to a whole number, so 2.3 stages shows as 3 and exactly 2 as 2.
         If Form1.Stufenzahl.Text = "" Then
             If Form1.Stufenarbeit.Text = "" Then
             ElseIf Form1.Y.Text = "" Then
@@ -35,7 +35,7 @@ Module Mehrstufigkeit
                 Gesamtenergie = CDbl(Form1.Y.Text)
                 Stufenzahl = Gesamtenergie / Stufenenergie
 
-                Form1.Stufenzahl.Text = Format(Stufenzahl + 0.5, "0")
+                Form1.Stufenzahl.Text = Format(Math.Ceiling(Stufenzahl), "0")
             End If
         End If
 

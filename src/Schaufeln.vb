@@ -8,7 +8,7 @@ Module Schaufeln
             If Form1.beta1.Text = "" Then
 
             Else
-                If Form1.beta2.Text = "" Then
+                If Form1.beta2.Text = "" Or Form1.K_sch.Text = "" Or Form1.SaugmundD.Text = "" Then
 
                 Else
 

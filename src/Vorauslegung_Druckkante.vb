@@ -23,10 +23,10 @@ Module Vorauslegung_Druckkante
             Exit Sub
         Else
             If Form1.eta_sch.Text = "" Then
-                GoTo endedruckkante
+                Exit Sub
             End If
             If Form1.Stufenarbeit.Text = "" Then
-                GoTo endedruckkante
+                Exit Sub
             End If
             stuetzzahl = 0.75 'geschätzt
             stufenarbeit = Form1.Stufenarbeit.Text
@@ -60,9 +60,9 @@ endedruckkante:
 
                     ' A filled Drehzahl box takes precedence over the speed in Label5.
                     If Form1.Drehzahl.Text = "" Then
-                        n = Form1.Label5.Text 'gewählte Drehzahl in U/min
+                        n = Form1.Label5.Text 'gewählte Drehzahl in 1/s
                     Else
-                        n = Form1.Drehzahl.Text 'gewählte Drehzahl in U/min
+                        n = Form1.Drehzahl.Text 'gewählte Drehzahl in 1/s
 
                     End If
                     ' dV2 = uV2 / (pi * n) * 1000. It is shown without decimals.

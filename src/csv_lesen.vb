@@ -186,7 +186,7 @@ Module csv_lesen
 
             Form1.Label292.Text = Split(zeilen(59), ";")(2)
             Form1.Label130.Text = Split(zeilen(60), ";")(2)
-            Form1.K_sch.Text = Split(zeilen(61), ";")(2)   'zVplLa
+            Form1.K_sch.Text = Split(zeilen(61), ";")(2)
             Form1.z_La.Text = Split(zeilen(62), ";")(2)
             Dim zVpl As String
             zVpl = Split(zeilen(63), ";")(0)
@@ -196,7 +196,7 @@ Module csv_lesen
                 Form1.ComboBox5.SelectedIndex = 1
 
             End If
-            Form1.k_M.Text = Split(zeilen(64), ";")(2) 'zVpl
+            Form1.k_M.Text = Split(zeilen(64), ";")(2)
             Form1.Beta2v.Text = Split(zeilen(65), ";")(2)
             Form1.Label172.Text = Split(zeilen(66), ";")(2)
             Form1.Label137.Text = Split(zeilen(67), ";")(2)

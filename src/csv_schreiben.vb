@@ -47,7 +47,7 @@ Module csv_schreiben
         ' The string ends with ", ", so Split adds an empty last entry. That entry is what makes
         ' this list reach 24 items. Removing the trailing separator leaves only 23 items, and the
         ' loop then fails at index 23.
-        einheit1 = "m, m^2/s^2, m,  , m^2/s^2, m,  , m^2/s^2, m/s, m, bar,  , °C, kg/m^3, bar,  , m^3/h, m^3/h, m, m^2/s^2, 1/s,  1/s,  , "
+        einheit1 = "m, m^2/s^2, m,  , m^2/s^2, m,  , m^2/s^2, m/s, m, bar,  , °C, kg/m^3, bar,  , m^3/h, m^3/h, m, m^2/s^2, 1/s,  , 1/s, "
         einheit = Split(einheit1, ", ")
 
         ' In this section an empty field is written as a single space, not as an empty cell.
@@ -646,7 +646,7 @@ Module csv_schreiben
         Ueberschrift = Split(Ueberschrift1, ", ")
         label1 = "H_ges, y, H_s, eta_SL, Y_vSL, dH_DL, eta_DL, Y_vDL, c_UW, z, p_UW,  , T, rho, p_Da, Lambda_L, V_pkt, V_pktLa, H_sMax, Y_HM, n,  , n, S_y"
         Label = Split(label1, ", ")
-        einheit1 = "m, m^2/s^2, m,  , m^2/s^2, m,  , m^2/s^2, m/s, m, bar,  , °C, kg/m^3, bar,  , m^3/h, m^3/h, m, m^2/s^2, 1/s,  1/s,  , "
+        einheit1 = "m, m^2/s^2, m,  , m^2/s^2, m,  , m^2/s^2, m/s, m, bar,  , °C, kg/m^3, bar,  , m^3/h, m^3/h, m, m^2/s^2, 1/s,  , 1/s, "
         einheit = Split(einheit1, ", ")
 
         If Form1.Hges.Text = "" Then

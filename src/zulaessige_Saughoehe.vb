@@ -22,9 +22,10 @@ Module zulaessige_Saughoehe
             If Form1.Halteenergie.Text = "" Then
                 GoTo anderesgesucht
             End If
-            ' This passes if either density field is filled. The medium selection then decides
-            ' which one is read.
-            If Form1.Labelwasserdichte.Text = "" And Form1.TextboxWasserdichte.Text = "" Then
+            ' The medium selection decides which density and vapour pressure are read; both must be
+            ' filled.
+            If (Form1.ComboBox1.SelectedIndex = 0 And (Form1.Labelwasserdichte.Text = "" Or Form1.Labelwasserdruck.Text = "")) Or
+               (Form1.ComboBox1.SelectedIndex <> 0 And (Form1.TextboxWasserdichte.Text = "" Or Form1.DruckDa.Text = "")) Then
                 GoTo anderesgesucht
             End If
 
@@ -57,7 +58,8 @@ anderesgesucht:
             If Form1.verlSL.Text = "" Then
                 GoTo halteendgueltig
             End If
-            If Form1.Labelwasserdichte.Text = "" And Form1.TextboxWasserdichte.Text = "" Then
+            If (Form1.ComboBox1.SelectedIndex = 0 And (Form1.Labelwasserdichte.Text = "" Or Form1.Labelwasserdruck.Text = "")) Or
+               (Form1.ComboBox1.SelectedIndex <> 0 And (Form1.TextboxWasserdichte.Text = "" Or Form1.DruckDa.Text = "")) Then
                 GoTo halteendgueltig
             End If
             If Form1.zulSaughoehe.Text = "" Then

@@ -29,6 +29,7 @@ Public Class Betriebswerte
         Assert.True(f.Drehzahl.Visible)
         Assert.False(f.Label5.Visible)
         Assert.Equal("", f.Drehzahl.Text)
+        Assert.Equal("", f.Label5.Text)
     End Sub
 
     <Fact>
@@ -49,7 +50,7 @@ Public Class Betriebswerte
     End Sub
 
     ''' <summary>Das Beispiel der Betriebswerte: Hges 50, ΔH_DL 45, V̇ 100, Wasser 20 °C, 2-poliger Motor.</summary>
-    Shared Function Betriebswerte_berechnet() As Form1
+    Shared Function Betriebswerte_berechnet(Optional abweichend As Action(Of Form1) = Nothing) As Form1
         Dim f = NeuesForm1()
         f.RadioButton6.Checked = True
         f.RadioButton9.Checked = True
@@ -68,6 +69,7 @@ Public Class Betriebswerte
         f.RadioButton14.Checked = True
         f.HoeheNN.Text = "100"
         f.GeschwUW.Text = "0"
+        If abweichend IsNot Nothing Then abweichend(f)
         f.TabControl1.SelectedIndex = 2
         f.Button4.PerformClick()
         Return f
@@ -78,6 +80,45 @@ Public Class Betriebswerte
         Dim f = Betriebswerte_berechnet()
         Assert.Equal({"490,500", "5", "117,647", "0,077", "19,429", "1,001", "60,501", "3,310"},
                      {f.Y.Text, f.Hs.Text, f.V_pktLa.Text, f.spezDrehzahl.Text, f.P_e.Text, f.DruckUW.Text, f.Halteenergie.Text, f.zulSaughoehe.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Fehlende_oder_abweichende_Eingaben()
+        ' Sonstiger Antrieb ohne Drehzahl: alles, was n braucht, bleibt leer, auch D_W,min am Regler.
+        Dim f = Betriebswerte_berechnet(Sub(g) g.ComboBox6.SelectedIndex = 2)
+        Regler(f.TrackBar2, 15)
+        Assert.Equal({"", "", "", "19,429"}, {f.spezDrehzahl.Text, f.Halteenergie.Text, f.WellenDmin.Text, f.P_e.Text})
+        ' Stufenzahl aus ΔY: 490,5 / 245,25 sind genau 2 Stufen.
+        f = Betriebswerte_berechnet(Sub(g)
+                                        g.Stufenzahl.Text = ""
+                                        g.Stufenarbeit.Text = "245,25"
+                                    End Sub)
+        Assert.Equal("2", f.Stufenzahl.Text)
+        ' Wasser ohne Temperatur: keine Dichte, also keine Leistung und keine Saughöhe.
+        f = Betriebswerte_berechnet(Sub(g)
+                                        g.Labelwasserdichte.Text = ""
+                                        g.Labelwasserdruck.Text = ""
+                                        g.TextboxWasserdichte.Text = "1000"
+                                    End Sub)
+        Assert.Equal({"", ""}, {f.P_e.Text, f.zulSaughoehe.Text})
+        Assert.Equal(Color.Red, f.Labelwasserdichte.ForeColor)
+        ' Sonstiges Medium ohne Dampfdruck: Leistung ja, Saughöhe nein.
+        f = Betriebswerte_berechnet(Sub(g)
+                                        g.ComboBox1.SelectedIndex = 1
+                                        g.TextboxWasserdichte.Text = "998,2"
+                                    End Sub)
+        Assert.Equal({"19,429", ""}, {f.P_e.Text, f.zulSaughoehe.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Druckleitungshoehe_aus_Gesamt_und_Saughoehe()
+        Dim f = NeuesForm1()
+        f.TabControl1.SelectedIndex = 1
+        f.RadioButton6.Checked = True
+        f.Hges.Text = "50"
+        f.Hs.Text = "5"
+        Berechne_Hoehen()
+        Assert.Equal({"490,500", "45"}, {f.Y.Text, f.dHDL.Text})
     End Sub
 
     <Fact>

@@ -28,6 +28,7 @@ Public Class Dateien
         datname = "rundlauf"
         gesamtliste()
         Dim vorher = Felder(f)
+        Assert.Contains("gewaehlte Laufraddrehzahl; n; 48; 1/s", IO.File.ReadAllLines(sdatei & "/rundlauf.csv"))
         f = NeuesForm1()
         dateipfad = sdatei & "/rundlauf.csv"
         lese_csv()
@@ -41,6 +42,7 @@ Public Class Dateien
         Abmessungen.Geometrie_berechnet(f)
         sdatei = IO.Path.GetTempPath().TrimEnd("/"c)
         Dim blaetter = {(CType(AddressOf daten_lesen_vorgaben, Action), "Vorgaben", "Gesamtfoerderhoehe; H_ges; 50; m"),
+                        (AddressOf daten_lesen_vorgaben, "Vorgaben", "gewaehlte Laufraddrehzahl; n; 48; 1/s"),
                         (AddressOf daten_lesen_Pumpenbauart, "Pumpenbauart", "Antriebsleistung; P_e; 19,429; kW"),
                         (AddressOf daten_lesen_Abmessungen1, "Abmessungen 1", "Schaufelfaktor; K; 6,5;  "),
                         (AddressOf daten_lesen_Abmessungen2, "Abmessungen2", "Relativstroemungswinkel; beta2; 25; °")}
@@ -51,6 +53,17 @@ Public Class Dateien
             Assert.Equal(blatt.Item2, zeilen(0))
             Assert.Contains(blatt.Item3, zeilen)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Anlagendatei_liefert_P_e()
+        Dim f = NeuesForm1()
+        f.ComboBox1.SelectedIndex = 1
+        Dim datei = IO.Path.Combine(IO.Path.GetTempPath(), "anlage.txt")
+        IO.File.WriteAllText(datei, "Anlage 1" & vbCrLf & "Q;3;m" & vbCrLf & "P_e;5,2;kW" & vbCrLf)
+        Fenster.Dateiname.dName.Text = datei
+        Daten_ablesen()
+        Assert.Equal("5,2", f.P_e.Text)
     End Sub
 
     <Fact>
