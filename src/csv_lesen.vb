@@ -56,6 +56,15 @@ Module csv_lesen
 
             maxzeile = UBound(zeilen)
 
+            ' The writers put an empty field as a blank value cell; it is read back empty.
+            For i = 0 To maxzeile
+                Dim zelle() As String = Split(zeilen(i), ";")
+                If UBound(zelle) >= 2 AndAlso Trim(zelle(2)) = "" Then
+                    zelle(2) = ""
+                    zeilen(i) = Join(zelle, ";")
+                End If
+            Next
+
             ' Rows are read by fixed position, with the value in the third field, so the file
             ' layout must match these indexes exactly. Some rows, such as 31 to 34, are not read.
             Form1.Hges.Text = Split(zeilen(7), ";")(2)
@@ -136,13 +145,17 @@ Module csv_lesen
             Form1.P_e.Text = Split(zeilen(43), ";")(2)
 
             'Textboxen
-            Form1.TrackBar2.Value = CDbl(Split(zeilen(48), ";")(2))
-            ' The box shows the trackbar's integer value, not the raw text of row 48.
-            Form1.zulTorsion.Text = Form1.TrackBar2.Value
+            If Split(zeilen(48), ";")(2) <> "" Then
+                Form1.TrackBar2.Value = CDbl(Split(zeilen(48), ";")(2))
+                ' The box shows the trackbar's integer value, not the raw text of row 48.
+                Form1.zulTorsion.Text = Form1.TrackBar2.Value
+            End If
             Form1.WellenDmin.Text = Split(zeilen(49), ";")(2)
             Form1.WellenD.Text = Split(zeilen(50), ";")(2)
-            Form1.TrackBar1.Value = CDbl(Split(zeilen(51), ";")(2))
-            Form1.NabenD.Text = Form1.TrackBar1.Value
+            If Split(zeilen(51), ";")(2) <> "" Then
+                Form1.TrackBar1.Value = CDbl(Split(zeilen(51), ";")(2))
+                Form1.NabenD.Text = Form1.TrackBar1.Value
+            End If
             ' Einlaufziffer and c_SM go into their labels only: TrackBar3 and TrackBar4 hold other
             ' scales in ranges that their Scroll handlers set when they are moved.
             Form1.Einlaufziffer.Text = Split(zeilen(52), ";")(2)

@@ -37,6 +37,23 @@ Public Class Dateien
         Assert.Equal(vorher, Felder(f))
     End Sub
     <Fact>
+    Public Sub Halb_ausgefuellt_sichern_laden_und_weiterrechnen()
+        sdatei = IO.Path.GetTempPath().TrimEnd("/"c)
+        datname = "halb"
+        Betriebswerte.Betriebswerte_berechnet(Sub(g) gesamtliste())
+        Dim f = NeuesForm1()
+        dateipfad = sdatei & "/halb.csv"
+        lese_csv()
+        ' Die Optionen stehen nicht in der Datei; der Benutzer wählt sie wie vorher.
+        f.RadioButton6.Checked = True
+        f.RadioButton9.Checked = True
+        f.RadioButton14.Checked = True
+        f.TabControl1.SelectedIndex = 2
+        f.Button4.PerformClick()
+        Assert.Equal({"490,500", "19,429", ""}, {f.Y.Text, f.P_e.Text, f.zulTorsion.Text})
+    End Sub
+
+    <Fact>
     Public Sub Seitenblaetter_mit_Ueberschrift_Zeilen_und_Einheiten()
         Dim f = Betriebswerte.Betriebswerte_berechnet()
         Abmessungen.Geometrie_berechnet(f)
