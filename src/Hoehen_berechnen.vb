@@ -70,9 +70,6 @@ Module Hoehen_berechnen
         Else
             If Form1.dHDL.Text = "" Then
                 If Form1.Hges.Text = "" Then
-                    If Form1.Hges.Text = "" Then
-
-                    End If
 
                 Else
                     If Form1.Hs.Text = "" Then

@@ -36,7 +36,6 @@ Module Vorauslegung_Druckkante
             lambda_z = stufenarbeit / (stuetzzahl * eta_sch)
         End If
 
-endedruckkante:
         'Schaufelbreite berechnen
 
         b = 0.87 * Form1.mSaugseitenV.Text 'Schaufelbreite b2
