@@ -70,7 +70,7 @@ Module Geometrie
         Dim n As Double
         Dim u1 As Double
 
-        '1. zu berechnende Größe: Durchmesser1
+        '1. zu berechnende Größe: u1
         If Form1.Durchmesser1.Text = "" Then
             GoTo 10
         End If
@@ -79,7 +79,7 @@ Module Geometrie
         If Form1.Drehzahl.Text = "" And Form1.Label5.Text = "" Then
             GoTo 10
         End If
-        u1 = CDbl(Form1.Durchmesser1.Text)
+        d1 = CDbl(Form1.Durchmesser1.Text)
 
         ' Indexes 0 and 1 read Label5 and index 2 reads Drehzahl. With no selection n stays 0.
         Select Case Form1.ComboBox6.SelectedIndex
@@ -93,11 +93,11 @@ Module Geometrie
 
         End Select
 
-        ' Here u1 holds the diameter and d1 the speed. For example 96 / 1000 * π * 24 = 7.238.
-        d1 = u1 / 1000 * Math.PI * n
-        Form1.uV1.Text = Format(d1, "0.000")
+        ' For example 96 / 1000 * π * 24 = 7.238.
+        u1 = d1 / 1000 * Math.PI * n
+        Form1.uV1.Text = Format(u1, "0.000")
 10:
-        '2. zu berechnende Größe: u1
+        '2. zu berechnende Größe: Durchmesser1
         If Form1.Durchmesser1.Text = "" Then
             If Form1.uV1.Text = "" Then
                 GoTo 20
@@ -105,9 +105,7 @@ Module Geometrie
             If Form1.Drehzahl.Text = "" And Form1.Label5.Text = "" Then
                 GoTo 20
             End If
-            Dim u As Double
-            Dim d As Double
-            d = CDbl(Form1.uV1.Text)
+            u1 = CDbl(Form1.uV1.Text)
             Select Case Form1.ComboBox6.SelectedIndex
 
                 Case 0
@@ -118,8 +116,8 @@ Module Geometrie
                     n = CDbl(Form1.Drehzahl.Text)
 
             End Select
-            u = (d / (n * Math.PI)) * 1000
-            Form1.Durchmesser1.Text = Format(u, "0.000")
+            d1 = (u1 / (n * Math.PI)) * 1000
+            Form1.Durchmesser1.Text = Format(d1, "0.000")
         End If
 20:
         '3. zu berechnende Größe: n1
@@ -130,12 +128,12 @@ Module Geometrie
             If Form1.Durchmesser1.Text = "" Then
                 GoTo 30
             End If
-            Dim u As Double, d As Double, n1 As Double
-            d = CDbl(Form1.uV1.Text)
-            u = CDbl(Form1.Durchmesser1.Text)
+            Dim n1 As Double
+            u1 = CDbl(Form1.uV1.Text)
+            d1 = CDbl(Form1.Durchmesser1.Text)
             ' The result is written to nmax, not to a speed field, so the step 3 guard stays true
             ' on later calls.
-            n1 = (d / ((Math.PI * u) / 1000))
+            n1 = (u1 / ((Math.PI * d1) / 1000))
             Form1.nmax.Text = Format(n1, "0.000")
         End If
 30:
@@ -144,7 +142,6 @@ Module Geometrie
 
     Public Sub berechne_beta1()
         Dim a1 As Double
-        Dim c1 As Double
         Dim u1 As Double
         Dim beta1 As Double
 
@@ -179,12 +176,10 @@ Module Geometrie
             If Form1.uV1.Text = "" Then
                 GoTo 20
             End If
-            Dim beta As Double = CDbl(Form1.beta1.Text)
-            Dim u1vert As Double
-            u1vert = CDbl(Form1.uV1.Text)
-            Dim Vha As Double
-            Vha = Math.Tan(beta * Math.PI / 180) * u1vert
-            Form1.aV1.Text = Format(Vha, "0.000")
+            beta1 = CDbl(Form1.beta1.Text)
+            u1 = CDbl(Form1.uV1.Text)
+            a1 = Math.Tan(beta1 * Math.PI / 180) * u1
+            Form1.aV1.Text = Format(a1, "0.000")
         End If
 20: ' zu berechnen: u_1
         If Form1.uV1.Text = "" Then
@@ -194,11 +189,10 @@ Module Geometrie
             If Form1.aV1.Text = "" Then
                 GoTo 30
             End If
-            Dim a1vert As Double, beta As Double, uxy As Double
-            a1vert = CDbl(Form1.aV1.Text)
-            beta = CDbl(Form1.beta1.Text)
-            uxy = a1vert / Math.Tan(beta * Math.PI / 180)
-            Form1.uV1.Text = Format(uxy, "0.000")
+            a1 = CDbl(Form1.aV1.Text)
+            beta1 = CDbl(Form1.beta1.Text)
+            u1 = a1 / Math.Tan(beta1 * Math.PI / 180)
+            Form1.uV1.Text = Format(u1, "0.000")
         End If
 30:
 
@@ -225,7 +219,7 @@ Module Geometrie
     End Sub
 
     Public Sub Schaufelwinkelbeiwert()
-        'Berechung des Schaufelwinkelbeiwerts in Label120, = k
+        'Berechung des Schaufelwinkelbeiwerts in Label183, = k
         'k sei folgendermaßen vorberechnet : k = 0.6 (1 + (Beta2/60))
         If Form1.beta2.Text = "" Then
             Exit Sub
@@ -270,25 +264,24 @@ Module Geometrie
             Exit Sub
         End If
         Dim z As Double = CDbl(Form1.z_La.Text)
-        Dim H2 As Double
-        Dim phiwert As Double
-        Dim wert As Double
-        phiwert = CDbl(Form1.Label182.Text)
-        If CDbl(Form1.Label182.Text) < 0.5 Then
+        Dim k_M As Double
+        Dim p As Double
+        phi = CDbl(Form1.Label182.Text)
+        If phi < 0.5 Then
             ' With k = 0.9, z = 6 and phi = 0.4 this gives 1.8 / (6 * 0.84) = 0.357. When phi is 1
             ' the divisor is zero.
-            wert = (k * 2) / (z * (1 - (phiwert ^ 2)))
+            p = (k * 2) / (z * (1 - (phi ^ 2)))
         Else
             ' This branch is reached only when phi is at least 0.5, which is the one case where
             ' kprima was set above.
-            wert = (kprima * 2) / (z * (1 - (phiwert ^ 2)))
+            p = (kprima * 2) / (z * (1 - (phi ^ 2)))
         End If
-        Form1.Label241.Text = Format(wert, "0.000")
+        Form1.Label241.Text = Format(p, "0.000")
 
-        ' With wert = 0.357, H2 = 1 / 1.357 = 0.737. Schaufelenergie reads it back from Label293,
+        ' With p = 0.357, k_M = 1 / 1.357 = 0.737. Schaufelenergie reads it back from Label293,
         ' so the call has to come after this line.
-        H2 = 1 / (1 + wert)
-        Form1.Label293.Text = Format(H2, "0.000")
+        k_M = 1 / (1 + p)
+        Form1.Label293.Text = Format(k_M, "0.000")
         Schaufelenergie()
     End Sub
 
@@ -307,28 +300,28 @@ Module Geometrie
         Dim beta2 As Double
         Dim Stufenarbeit As Double
         Dim eta_sch As Double
-        Dim H2 As Double = CDbl(Form1.Label293.Text)
+        Dim k_M As Double = CDbl(Form1.Label293.Text)
         Dim c2m As Double
-        Dim m As Double
+        Dim Y_schUnendl As Double
         Dim u2wert_aus_ew As Double
 
         Stufenarbeit = CDbl(Form1.Stufenarbeit.Text)
         eta_sch = CDbl(Form1.eta_sch.Text)
 
 
-        ' The divisor is the product of Label293 (H2) and eta_sch, so 500 / (0.737 * 0.9) gives
+        ' The divisor is the product of Label293 (k_M) and eta_sch, so 500 / (0.737 * 0.9) gives
         ' about 753.8. Label293 and beta2 are read without an empty check, so
         ' Schaufelwinkelbeiwert has to fill them first.
-        m = Stufenarbeit / (H2 * eta_sch)
+        Y_schUnendl = Stufenarbeit / (k_M * eta_sch)
 
         beta2 = CDbl(Form1.beta2.Text)
 
         ' The same 0.87 factor on the meridional speed is used in Laufradbreite.
         c2m = 0.87 * CDbl(Form1.mSaugseitenV.Text)
-        u2wert_aus_ew = c2m / (2 * Math.Tan(beta2 * Math.PI / 180)) + Math.Sqrt(m + (c2m / (2 * Math.Tan(beta2 * Math.PI / 180))) ^ 2)
+        u2wert_aus_ew = c2m / (2 * Math.Tan(beta2 * Math.PI / 180)) + Math.Sqrt(Y_schUnendl + (c2m / (2 * Math.Tan(beta2 * Math.PI / 180))) ^ 2)
 
         Form1.uV2.Text = Format(u2wert_aus_ew, "0.000")
-        Form1.Label297.Text = Format(m, "0.000")
+        Form1.Label297.Text = Format(Y_schUnendl, "0.000")
 
     End Sub
 
@@ -442,9 +435,9 @@ Module Geometrie
             ' tau1 comes from berechne_tau1. For example 1.03 * 2 = 2.06.
             Dim tau1 As Double = CDbl(Form1.tau1.Text)
             Dim cm1 As Double = CDbl(Form1.mSaugseitenV.Text)
-            Dim geschwindigkeita As Double
-            geschwindigkeita = tau1 * cm1
-            Form1.aV1.Text = Format(geschwindigkeita, "0.000")
+            Dim a1 As Double
+            a1 = tau1 * cm1
+            Form1.aV1.Text = Format(a1, "0.000")
         End If
 10:
         '[(Cx)2 + (Cy)2 = (Cxy)2]
@@ -455,10 +448,10 @@ Module Geometrie
             If Form1.uV1.Text = "" Then
                 GoTo 20
             End If
-            Dim a As Double = CDbl(Form1.aV1.Text)
-            Dim b As Double = CDbl(Form1.uV1.Text)
+            Dim a1 As Double = CDbl(Form1.aV1.Text)
+            Dim u1 As Double = CDbl(Form1.uV1.Text)
             ' Hypotenuse of the right triangle. For example sqrt(2.4² + 7.238²) = 7.626.
-            Dim w1 As Double = Math.Sqrt(a ^ 2 + b ^ 2)
+            Dim w1 As Double = Math.Sqrt(a1 ^ 2 + u1 ^ 2)
             Form1.rV1.Text = Format(w1, "0.000")
         End If
 
@@ -470,12 +463,12 @@ Module Geometrie
             If Form1.aV1.Text = "" Then
                 GoTo 30
             End If
-            Dim a As Double = CDbl(Form1.aV1.Text)
+            Dim a1 As Double = CDbl(Form1.aV1.Text)
             Dim w1 As Double = CDbl(Form1.rV1.Text)
-            Dim b As Double
-            ' If w1 is smaller than a the root is NaN.
-            b = Math.Sqrt(w1 ^ 2 - a ^ 2)
-            Form1.uV1.Text = Format(b, "0.000")
+            Dim u1 As Double
+            ' If w1 is smaller than a1 the root is NaN.
+            u1 = Math.Sqrt(w1 ^ 2 - a1 ^ 2)
+            Form1.uV1.Text = Format(u1, "0.000")
         End If
 30:
     End Sub
@@ -494,9 +487,9 @@ Module Geometrie
             ' tau2 comes from berechne_tau2.
             Dim tau2 As Double = CDbl(Form1.tau2.Text)
             Dim cm2 As Double = CDbl(Form1.mSaugseitenV.Text)
-            Dim geschwindigkeita As Double
-            geschwindigkeita = tau2 * cm2
-            Form1.aV2.Text = Format(geschwindigkeita, "0.000")
+            Dim a2 As Double
+            a2 = tau2 * cm2
+            Form1.aV2.Text = Format(a2, "0.000")
         End If
 10:     'u2 kann nun auch berechnet werden, dazu stehen uns die Werte w2 und a2 zur Verfügung
         '[(Cx)2 + (Cy)2 = (Cxy)2]
@@ -507,9 +500,9 @@ Module Geometrie
             If Form1.uV2.Text = "" Then
                 GoTo 20
             End If
-            Dim a As Double = CDbl(Form1.aV2.Text)
-            Dim b As Double = CDbl(Form1.uV2.Text)
-            Dim w2 As Double = Math.Sqrt(a ^ 2 + b ^ 2)
+            Dim a2 As Double = CDbl(Form1.aV2.Text)
+            Dim u2 As Double = CDbl(Form1.uV2.Text)
+            Dim w2 As Double = Math.Sqrt(a2 ^ 2 + u2 ^ 2)
             Form1.rV2.Text = Format(w2, "0.000")
         End If
 
@@ -521,11 +514,11 @@ Module Geometrie
             If Form1.aV2.Text = "" Then
                 GoTo 30
             End If
-            Dim a As Double = CDbl(Form1.aV2.Text)
-            Dim w1 As Double = CDbl(Form1.rV2.Text)
-            Dim b As Double
-            b = Math.Sqrt(w1 ^ 2 - a ^ 2)
-            Form1.uV2.Text = Format(b, "0.000")
+            Dim a2 As Double = CDbl(Form1.aV2.Text)
+            Dim w2 As Double = CDbl(Form1.rV2.Text)
+            Dim u2 As Double
+            u2 = Math.Sqrt(w2 ^ 2 - a2 ^ 2)
+            Form1.uV2.Text = Format(u2, "0.000")
         End If
 30:     'nun wird die Absoluten Geschwindigkeit aV2 berechnet, dazu müsste die Umfangsgeschwindigkeit u2 bekannt sein.
         If Form1.aV2.Text = "" Then
@@ -535,12 +528,12 @@ Module Geometrie
             If Form1.uV2.Text = "" Then
                 GoTo 40
             End If
-            Dim w2 As Double
-            Dim b As Double = CDbl(Form1.uV2.Text)
-            Dim a As Double = CDbl(Form1.rV2.Text)
-            ' a holds rV2 here. If uV2 exceeds it the root is NaN.
-            w2 = Math.Sqrt(a ^ 2 - b ^ 2)
-            Form1.aV2.Text = Format(w2, "0.000")
+            Dim a2 As Double
+            Dim u2 As Double = CDbl(Form1.uV2.Text)
+            Dim w2 As Double = CDbl(Form1.rV2.Text)
+            ' If uV2 exceeds rV2 the root is NaN.
+            a2 = Math.Sqrt(w2 ^ 2 - u2 ^ 2)
+            Form1.aV2.Text = Format(a2, "0.000")
         End If
 40:
 
