@@ -9,7 +9,7 @@ Module Ablesen_von_Anlagendaten
         Dim Zeilentext As String
         Dim lines As Integer
         Dim Textinhalt As String
-        Dim Leer As String
+        Dim Zeile As String
         Dim k As Integer
         'Lesen der Variablendatei
         Dim Datenfile_dateneingabe As StreamReader
@@ -20,34 +20,34 @@ Module Ablesen_von_Anlagendaten
         Textinhalt = ""
         Dim text As String()
 
-        ' Every line is appended with vbCrLf, so each stored line ends in a Chr(13) that the loop
+        ' Every line is appended with vbCrLf, so each stored line ends in a vbCr that the loop
         ' below uses to find line ends.
         Do While Datenfile_dateneingabe.Peek <> -1
             'Anzahl der Zeilen der geöffneten Datei Textinhalt zählen
-            Leer = Datenfile_dateneingabe.ReadLine
+            Zeile = Datenfile_dateneingabe.ReadLine
 
             If lines >= 1 Then
-                Textinhalt = Textinhalt + Leer + vbCrLf
+                Textinhalt = Textinhalt + Zeile + vbCrLf
             End If
             lines = lines + 1
         Loop
         Datenfile_dateneingabe.Close()
 
         k = 1
-        Dim lines_array As Integer = Textinhalt.Length - 1
+        Dim letztes_Zeichen As Integer = Textinhalt.Length - 1
 
         Dim i As Integer
 
-        ReDim text(lines_array)
+        ReDim text(letztes_Zeichen)
 
         ' Characters are compared from index 1 on; the last character of Textinhalt, the final
         ' line feed, is never visited.
-        For i = 1 To lines_array
+        For i = 1 To letztes_Zeichen
 
             text(i) = Mid$(Textinhalt, i, 1)
 
             ' A line is only evaluated once its carriage return is reached.
-            If Text(i) = Chr(13) Then
+            If text(i) = vbCr Then
                 Zeilentext = Mid$(Textinhalt, k, i - k)
                 k = i + 2
 

@@ -21,7 +21,7 @@ Module Antriebsleistung_berechnen
         End Select
 
         Dim fdP, fdV, feta_e As Double
-        Dim A, P_Mittelwert, v_rohr, m_punkt As Double
+        Dim P_Antrieb As Double
 
         ' Only the first empty field is marked and reported per run.
         If Form1.Y.Text = "" Then
@@ -44,9 +44,9 @@ Module Antriebsleistung_berechnen
 
             ' V/3600 turns per hour into per second. Example: rho 1000, V 36, Y 100, eta 0.5 gives
             ' 2.000.
-            P_Mittelwert = (((rho * (fdV / 3600) * fdP) / (feta_e * 1000)))
+            P_Antrieb = (((rho * (fdV / 3600) * fdP) / (feta_e * 1000)))
 
-            Form1.P_e.Text = Format(P_Mittelwert, "0.000")
+            Form1.P_e.Text = Format(P_Antrieb, "0.000")
 
         End If
 

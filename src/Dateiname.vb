@@ -50,6 +50,6 @@ Public Class Dateiname
             tabb5 = False
         End If
 
-        MsgBox("Eingaben wurden gesichert.", 64)
+        MsgBox("Eingaben wurden gesichert.", MsgBoxStyle.Information)
     End Sub
 End Class

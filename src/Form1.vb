@@ -494,8 +494,8 @@ Partial Public Class Form1
         Dim wEinlaufziffer As Double     'Einlaufziffer
         Dim wspezDrehzahl As Double
         Dim wStufenarbeit As Double
-        Dim AVSauOut As Double
-        Dim AVSauIn As Double
+        Dim wmSaugseitenV As Double
+        Dim wSaugmundV As Double
 
 
         If spezDrehzahl.Text <> "" Then
@@ -515,34 +515,34 @@ Partial Public Class Form1
             wStufenarbeit = Stufenarbeit.Text
 
             ' Velocity is ε·√(2·Y). Example: ε = 0.15 and Y = 500 give 0.15·31.62 ≈ 4.74.
-            AVSauOut = wEinlaufziffer * (2 * wStufenarbeit) ^ (0.5)
-            mSaugseitenV.Text = Format(AVSauOut, "0.0")
+            wmSaugseitenV = wEinlaufziffer * (2 * wStufenarbeit) ^ (0.5)
+            mSaugseitenV.Text = Format(wmSaugseitenV, "0.0")
         End If
        
         If mSaugseitenV.Text <> "" Then
             ' This uses the same TrackBar4 factor as TrackBar4_Scroll, so both paths give the same
             ' SaugmundV.
-            AVSauIn = mSaugseitenV.Text / (TrackBar4.Value / 1000)
-            SaugmundV.Text = Format(AVSauIn, "0.0")
+            wSaugmundV = mSaugseitenV.Text / (TrackBar4.Value / 1000)
+            SaugmundV.Text = Format(wSaugmundV, "0.0")
         End If
         saugmunddurchmesser()
     End Sub
 
     Private Sub TrackBar4_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar4.Scroll
-        Dim AVSauIn As Double
-        Dim AVSauOut As Double
+        Dim wSaugmundV As Double
+        Dim wFaktor As Double
 
         ' The slider covers a factor of 1.000 to 1.250 in thousandths.
         TrackBar4.Minimum = 1000
         TrackBar4.Maximum = 1250
 
         If mSaugseitenV.Text <> "" Then
-            AVSauOut = TrackBar4.Value / 1000
+            wFaktor = TrackBar4.Value / 1000
             ' Example: mSaugseitenV = 4.7 and slider 1100 give 4.7 / 1.1 ≈ 4.27.
-            AVSauIn = mSaugseitenV.Text / AVSauOut
+            wSaugmundV = mSaugseitenV.Text / wFaktor
 
 
-            SaugmundV.Text = Format(AVSauIn, "0.0")
+            SaugmundV.Text = Format(wSaugmundV, "0.0")
         End If
         saugmunddurchmesser()
     End Sub

@@ -27,10 +27,10 @@ Module Hoehen_berechnen
             Else
                 Hges = CDbl(Form1.Hges.Text)
                 ' Y = g·H with g = 9.81, e.g. 10 → 98.1.
-                Hges = Hges * 9.81
+                Y = Hges * 9.81
 
 
-                Form1.Y.Text = Format(Hges, "0.000")
+                Form1.Y.Text = Format(Y, "0.000")
 
                 SL_DL()
             End If

@@ -10,11 +10,9 @@ Module Laufraddurchsatz
             If Form1.Liefergrad.Text = "" Then
             ElseIf Form1.V_pkt.Text = "" Then
             Else
-                Liefergrad = CDbl(Form1.V_pkt.Text)
-                Laufraddurchsatz = CDbl(Form1.Liefergrad.Text)
-                ' Throughput = flow / delivery ratio. Here Liefergrad holds the flow and
-                ' Laufraddurchsatz holds the ratio.
-                Laufraddurchsatz = Liefergrad / Laufraddurchsatz
+                Liefergrad = CDbl(Form1.Liefergrad.Text)
+                ' Throughput = flow / delivery ratio.
+                Laufraddurchsatz = CDbl(Form1.V_pkt.Text) / Liefergrad
                 Form1.V_pktLa.Text = Format(Laufraddurchsatz, "0.000")
             End If
         End If
@@ -32,8 +30,7 @@ Module Laufraddurchsatz
                 Laufraddurchsatz = CDbl(Form1.V_pktLa.Text)
                 Liefergrad = CDbl(Form1.Liefergrad.Text)
                 ' Flow = throughput × delivery ratio, e.g. 100 × 0.9 = 90.
-                Liefergrad = Laufraddurchsatz * Liefergrad
-                Form1.V_pkt.Text = Format(Liefergrad, "0.000")
+                Form1.V_pkt.Text = Format(Laufraddurchsatz * Liefergrad, "0.000")
 
             End If
         End If

@@ -36,7 +36,7 @@ Module Maschinenhalteenergie
 
                 ' Dividing by 3600 turns the hourly flow into a per-second one. The power 4/3
                 ' undoes the 0.75 in the Sy formula, e.g. n = 2900 and 36 m³/h give n·√0.01 = 290.
-                YHM = ((n * (V_pkt / 3600) ^ 0.5) / Sy) ^ 1.3333333333333333
+                YHM = ((n * (V_pkt / 3600) ^ 0.5) / Sy) ^ (4 / 3)
 
 
                 Form1.Halteenergie.Text = Format(YHM, "0.000")
@@ -88,7 +88,6 @@ Module Maschinenhalteenergie
         End If
     End Sub
     Sub berechne_nmax()
-        Dim n As Double
         Dim Sy As Double
         Dim V_pkt As Double
         Dim YHM As Double

@@ -59,10 +59,8 @@ Module Mehrstufigkeit
     Sub berechne_spezDrehzahl()
 
         Dim n As Double
-        Dim Sy As Double
+        Dim V_pkt As Double
         Dim Stufenarbeit As Double
-        Dim Liefergrad As Double
-        Dim Laufraddurchsatz As Double
 
         Dim Flutzahl As Double
         Dim Stufenzahl As Double
@@ -75,8 +73,7 @@ Module Mehrstufigkeit
             If Form1.V_pkt.Text = "" Then
             ElseIf Form1.Stufenarbeit.Text = "" Then
             Else
-                ' Sy holds the flow here, not the suction number.
-                Sy = CDbl(Form1.V_pkt.Text)
+                V_pkt = CDbl(Form1.V_pkt.Text)
 
                 Select Case Form1.ComboBox6.SelectedIndex
 
@@ -92,7 +89,7 @@ Module Mehrstufigkeit
                 Stufenarbeit = CDbl(Form1.Stufenarbeit.Text)
 
                 ' Specific speed per stage; the flow is converted from per hour to per second.
-                spez_Drehzahl = (n * (Sy / 3600) ^ 0.5) / (Stufenarbeit ^ 0.75)
+                spez_Drehzahl = (n * (V_pkt / 3600) ^ 0.5) / (Stufenarbeit ^ 0.75)
 
                 Form1.spezDrehzahl.Text = Format(spez_Drehzahl, "0.000")
 
@@ -118,12 +115,12 @@ Module Mehrstufigkeit
             If Form1.Drehzahl.Text = "" Or Form1.V_pkt.Text = "" Or Form1.spezDrehzahl.Text = "" Then
             Else
 
-                Sy = CDbl(Form1.V_pkt.Text)
+                V_pkt = CDbl(Form1.V_pkt.Text)
                 ' The speed comes from Drehzahl regardless of ComboBox6.
                 n = CDbl(Form1.Drehzahl.Text)
                 spez_Drehzahl = CDbl(Form1.spezDrehzahl.Text)
 
-                Stufenarbeit = ((n * (Sy / 3600) ^ 0.5) / spez_Drehzahl) ^ (4 / 3)
+                Stufenarbeit = ((n * (V_pkt / 3600) ^ 0.5) / spez_Drehzahl) ^ (4 / 3)
 
                 Form1.Stufenarbeit.Text = Format(Stufenarbeit, "0.000")
             End If

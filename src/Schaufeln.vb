@@ -12,7 +12,7 @@ Module Schaufeln
 
                 Else
 
-                    Dim z_sch As Double = Form1.K_sch.Text
+                    Dim K_sch As Double = Form1.K_sch.Text
                     Dim D2 As Double = Form1.Durchmesser2.Text
                     Dim D1, beta1, beta2, Zaehler, Nenner, Winkel As Double
                     ' Rounded suction diameter plus 2, also written to Durchmesser1.
@@ -25,7 +25,7 @@ Module Schaufeln
                     ' Mean angle (β1 + β2) / 2, in radians.
                     Winkel = Math.PI * (beta1 + beta2) / 360
 
-                    Zaehler = z_sch * Math.Sin(Winkel) * (D1 + D2)
+                    Zaehler = K_sch * Math.Sin(Winkel) * (D1 + D2)
                     Nenner = D2 - D1
 
                     ' K_sch 6.5, D1 100, D2 300 and angles 20/30 give about 5.49, shown as 5.

@@ -38,7 +38,7 @@ Module csv_lesen
     ''' Fills Form1 from the file whose path is in dateipfad.
     ''' </summary>
     Sub lese_csv()
-        Dim fs, path, textstream, inhalt
+        Dim fs, textstream
         Dim zeilen() As String
         Dim maxzeile As Integer
 
@@ -48,11 +48,11 @@ Module csv_lesen
         If fs.FileExists(dateipfad) Then
             ' With default arguments OpenTextFile reads ANSI text, so the umlaut and β comparisons
             ' below match only files saved in the system code page.
-            path = fs.OpenTextFile(dateipfad)
+            textstream = fs.OpenTextFile(dateipfad)
             ' Only CRLF breaks split the file. With other line endings the indexed rows below do
             ' not exist and the access throws.
-            zeilen = Split(path.ReadAll, vbNewLine)
-            path.Close()
+            zeilen = Split(textstream.ReadAll, vbNewLine)
+            textstream.Close()
 
             maxzeile = UBound(zeilen)
 
@@ -201,11 +201,11 @@ Module csv_lesen
             Form1.Label130.Text = Split(zeilen(60), ";")(2)
             Form1.K_sch.Text = Split(zeilen(61), ";")(2)
             Form1.z_La.Text = Split(zeilen(62), ";")(2)
-            Dim zVpl As String
-            zVpl = Split(zeilen(63), ";")(0)
-            If zVpl = "Vorgabe: Relativströmungswinkel β2" Then
+            Dim Auslegungsart As String
+            Auslegungsart = Split(zeilen(63), ";")(0)
+            If Auslegungsart = "Vorgabe: Relativströmungswinkel β2" Then
                 Form1.ComboBox5.SelectedIndex = 0
-            ElseIf zVpl = "Vorgabe: Druckkantendurchmesser D2" Then
+            ElseIf Auslegungsart = "Vorgabe: Druckkantendurchmesser D2" Then
                 Form1.ComboBox5.SelectedIndex = 1
 
             End If

@@ -78,10 +78,9 @@ anderesgesucht:
                 p_da_in_Bar = Form1.DruckDa.Text
             End If
 
-            ' The same energy balance solved for the holding energy. The variable hzu is reused
-            ' for the result.
-            hzu = (p1 - p_da_in_Bar) * 100000 / rho + 0.5 * c1 ^ 2 - hv - hzu * 9.81
-            Form1.Halteenergie.Text = Format(hzu, "0.000")
+            ' The same energy balance solved for the holding energy.
+            ehaltereserve = (p1 - p_da_in_Bar) * 100000 / rho + 0.5 * c1 ^ 2 - hv - hzu * 9.81
+            Form1.Halteenergie.Text = Format(ehaltereserve, "0.000")
 
         End If
 halteendgueltig:
