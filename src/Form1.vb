@@ -282,11 +282,11 @@ Partial Public Class Form1
         medium_waehlen()
     End Sub
 
-    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles combowassertemp.SelectedIndexChanged
+    Private Sub combowassertemp_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles combowassertemp.SelectedIndexChanged
         sWasserdaten()
     End Sub
    
-    Private Sub ComboBox6_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
+    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
         Global.Kreiselpumpenberechnung.Drehzahl.Drehzahl_waehlen()
     End Sub
 

@@ -17,7 +17,7 @@ Module Vorauslegung_Druckkante
         End Select
     End Sub
     Public Sub Vordim_Druckkante()
-        Dim b, lambda_z, eta_sch, stufenarbeit, stuetzzahl, beta2, uV2, dV2, cdm2, n, c_a1 As Double
+        Dim c2m, lambda_z, eta_sch, stufenarbeit, stuetzzahl, beta2, uV2, dV2, cu2, n, psi As Double
         'Schaufelzahl berechnen
         If Form1.mSaugseitenV.Text = "" Then
             Exit Sub
@@ -36,9 +36,9 @@ Module Vorauslegung_Druckkante
             lambda_z = stufenarbeit / (stuetzzahl * eta_sch)
         End If
 
-        'Schaufelbreite berechnen
+        'Meridiangeschwindigkeit am Austritt berechnen
 
-        b = 0.87 * Form1.mSaugseitenV.Text 'Schaufelbreite b2
+        c2m = 0.87 * Form1.mSaugseitenV.Text 'wie in Schaufelenergie und Laufradbreite
 
 
         Select Case Form1.ComboBox5.SelectedIndex
@@ -52,9 +52,9 @@ Module Vorauslegung_Druckkante
                     End If
 
                     beta2 = Form1.Beta2v.Text
-                    ' Positive root of u² - (b / tan beta2) * u - lambda_z = 0. The angle is
+                    ' Positive root of u² - (c2m / tan beta2) * u - lambda_z = 0. The angle is
                     ' entered in degrees and converted to radians.
-                    uV2 = b / (2 * Math.Tan(beta2 * Math.PI / 180)) + Math.Sqrt(lambda_z + (b / (2 * Math.Tan(beta2 * Math.PI / 180))) ^ 2)
+                    uV2 = c2m / (2 * Math.Tan(beta2 * Math.PI / 180)) + Math.Sqrt(lambda_z + (c2m / (2 * Math.Tan(beta2 * Math.PI / 180))) ^ 2)
                     Form1.uV2.Text = Format(uV2, "0.000")
 
                     ' A filled Drehzahl box takes precedence over the speed in Label5.
@@ -89,19 +89,19 @@ endeDV2:
                     Else
                         n = Form1.Drehzahl.Text
                     End If
-                    c_a1 = Form1.Label172.Text
+                    psi = Form1.Label172.Text
 
 
-                    ' The tip speed follows from the stage work and the coefficient c_a1 as sqrt(2
-                    ' * stage work / c_a1).
-                    uV2 = Math.Sqrt((2 * stufenarbeit) / c_a1) 'Gl. 4.30
+                    ' The tip speed follows from the stage work and the pressure coefficient psi as
+                    ' sqrt(2 * stage work / psi).
+                    uV2 = Math.Sqrt((2 * stufenarbeit) / psi) 'Gl. 4.30
                     dV2 = uV2 / (Math.PI * n) * 1000
 
 
-                    ' This quotient is lambda_z / uV2. Beta2 is then taken from tan(beta2) = b /
-                    ' (uV2 - quotient) and shown in degrees.
-                    cdm2 = lambda_z / uV2 'cu2/u2
-                    beta2 = Math.Atan(b / (uV2 - cdm2)) * 180 / Math.PI 'in Grad
+                    ' The circumferential component is cu2 = lambda_z / uV2. Beta2 is then taken from
+                    ' tan(beta2) = c2m / (uV2 - cu2) and shown in degrees.
+                    cu2 = lambda_z / uV2
+                    beta2 = Math.Atan(c2m / (uV2 - cu2)) * 180 / Math.PI 'in Grad
 
                     Form1.Beta2v.Text = Format(beta2, "0.00")
                     Form1.uV2.Text = Format(uV2, "0.000")
