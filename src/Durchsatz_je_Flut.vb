@@ -1,7 +1,7 @@
 Module Durchsatz_je_Flut
 
     Public Sub berechne_DurchsatzjF()
-        Dim d, vf, v, f As Double
+        Dim d, v, f As Double
 
         ' Only an empty field is computed; e.g. V_pkt 12 and Flutzahl 3 give VFlut 4.000.
         If Form1.VFlut.Text = "" Then 'Durchsatz wird berechnet
@@ -27,9 +27,9 @@ Module Durchsatz_je_Flut
 
             d = CDbl(Form1.VFlut.Text)
             v = CDbl(Form1.V_pkt.Text)
-            vf = v / d
+            f = v / d
 
-            Form1.Flutzahl.Text = Format(vf, "0.000")
+            Form1.Flutzahl.Text = Format(f, "0.000")
         End If
     End Sub
 End Module

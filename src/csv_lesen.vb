@@ -116,17 +116,17 @@ Module csv_lesen
             Form1.nmax.Text = Split(zeilen(27), ";")(2)
 
 
-            Dim Allgantr As String
-            Allgantr = Split(zeilen(28), ";")(2)
+            Dim Motorbauart As String
+            Motorbauart = Split(zeilen(28), ";")(2)
             ' For the two motor choices, row 29 only fills a label. Only "Sonstiges" puts it into
             ' the editable Drehzahl box.
-            If Allgantr = " Elektromotor, 2-polig" Then
+            If Motorbauart = " Elektromotor, 2-polig" Then
                 Form1.ComboBox6.SelectedIndex = 0
                 Form1.Label5.Text = Split(zeilen(29), ";")(2)
-            ElseIf Allgantr = " Elektromotor, 4-polig" Then
+            ElseIf Motorbauart = " Elektromotor, 4-polig" Then
                 Form1.ComboBox6.SelectedIndex = 1
                 Form1.Label5.Text = Split(zeilen(29), ";")(2)
-            ElseIf Allgantr = " Sonstiges" Then
+            ElseIf Motorbauart = " Sonstiges" Then
                 Form1.ComboBox6.SelectedIndex = 2
                 Form1.Drehzahl.Text = Split(zeilen(29), ";")(2)
             End If
@@ -176,23 +176,23 @@ Module csv_lesen
                 Form1.ComboBox3.SelectedIndex = 2
             End If
 
-            Dim leitrad As String
-            leitrad = Split(zeilen(57), ";")(0)
-            If leitrad = "Gegossene Schaufeln" Then
+            Dim Schaufelausfuehrung As String
+            Schaufelausfuehrung = Split(zeilen(57), ";")(0)
+            If Schaufelausfuehrung = "Gegossene Schaufeln" Then
                 Form1.ComboBox4.SelectedIndex = 0
-            ElseIf leitrad = "Gefräste, gepresste, gewalzte Schaufeln, Blechausführung" Then
+            ElseIf Schaufelausfuehrung = "Gefräste, gepresste, gewalzte Schaufeln, Blechausführung" Then
                 Form1.ComboBox4.SelectedIndex = 1
-            ElseIf leitrad = "Druckguss, usw." Then
+            ElseIf Schaufelausfuehrung = "Druckguss, usw." Then
                 Form1.ComboBox4.SelectedIndex = 2
             End If
 
-            Dim leitschaufel As String
-            leitschaufel = Split(zeilen(58), ";")(0)
-            If leitschaufel = "Grauguss, Kupferlegierungen, Sonderstahlguss" Then
+            Dim Schaufelwerkstoff As String
+            Schaufelwerkstoff = Split(zeilen(58), ";")(0)
+            If Schaufelwerkstoff = "Grauguss, Kupferlegierungen, Sonderstahlguss" Then
                 Form1.ComboBox2.SelectedIndex = 0
-            ElseIf leitschaufel = "Leichtmetallguss" Then
+            ElseIf Schaufelwerkstoff = "Leichtmetallguss" Then
                 Form1.ComboBox2.SelectedIndex = 1
-            ElseIf leitschaufel = "Blech" Then
+            ElseIf Schaufelwerkstoff = "Blech" Then
                 Form1.ComboBox2.SelectedIndex = 2
 
             End If
