@@ -46,11 +46,10 @@ Module Laufraddurchsatz
             ElseIf Form1.V_pktLa.Text = "" Then
             Else
                 Laufraddurchsatz = CDbl(Form1.V_pktLa.Text)
-                Liefergrad = CDbl(Form1.V_pkt.Text)
 
                 ' Delivery ratio = flow / throughput; a zero throughput gives infinity or NaN, not
                 ' an error.
-                Liefergrad = Liefergrad / Laufraddurchsatz
+                Liefergrad = CDbl(Form1.V_pkt.Text) / Laufraddurchsatz
                 Form1.Liefergrad.Text = Format(Liefergrad, "0.000")
 
             End If
